@@ -1,0 +1,6 @@
+Public Class ReactionImage
+
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        Me.Dispose()
+    End Sub
+End Class
