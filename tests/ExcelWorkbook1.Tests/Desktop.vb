@@ -1,0 +1,97 @@
+''' <summary>
+''' Opens the workbook once through the start, as the program does, and runs each test on the one
+''' thread that owns its forms, closing what a test left open.
+''' </summary>
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+Friend Module Desktop
+
+    Private ReadOnly Owner As Control = StartThread()
+    Friend Excel As Start
+
+    Private Function StartThread() As Control
+        Dim ready As New ManualResetEventSlim()
+        Dim owner As Control = Nothing
+        Dim thread As New Thread(Sub()
+                                     owner = New Control()
+                                     owner.CreateControl()
+                                     ready.Set()
+                                     Application.Run()
+                                 End Sub)
+        thread.IsBackground = True
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.Start()
+        ready.Wait()
+        Return owner
+    End Function
+
+    Friend Sub Run(ByVal test As Action)
+        Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
+        Owner.Invoke(Sub()
+                         Try
+                             If Excel Is Nothing Then
+                                 Excel = Start.Open(AppDomain.CurrentDomain.BaseDirectory)
+                                 Excel.Window.Show()
+                             End If
+                             test()
+                         Catch ex As Exception
+                             failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
+                         Finally
+                             For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Excel?.Window).ToList()
+                                 form.Dispose()
+                             Next
+                         End Try
+                     End Sub)
+        failure?.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Waits until the newest open form of that type is the active window and has handled it.
+    ''' </summary>
+    Friend Function Shown(Of T As Form)() As T
+        Dim newest As T = Nothing
+        WaitFor(Function()
+                    newest = Application.OpenForms.OfType(Of T)().LastOrDefault()
+                    Return newest IsNot Nothing AndAlso Form.ActiveForm Is newest
+                End Function)
+        Return newest
+    End Function
+
+    ''' <summary>
+    ''' Clicks Sheet2's button as a user does, on Sheet2, answering I Agree where the agreement opens.
+    ''' </summary>
+    Friend Function OpenWizard() As WizardMainScreen
+        Globals.Sheet2.Activate()
+        Globals.Sheet2.RunWizard.PerformClick()
+        Application.OpenForms.OfType(Of LicenseAgreement)().SingleOrDefault()?.AgreeButton.PerformClick()
+        Return Shown(Of WizardMainScreen)()
+    End Function
+
+    Friend Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        Do Until condition()
+            If Date.Now > deadline Then Throw New TimeoutException()
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action, closing each message box that it opens; returns their captions.
+    ''' </summary>
+    Friend Function Answering(ByVal action As Action) As List(Of String)
+        Dim captions As New List(Of String)
+        Using timer As New System.Windows.Forms.Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                           captions.Add(box.Text)
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return captions
+    End Function
+
+End Module

@@ -1,0 +1,39 @@
+Public Class WizardTests
+
+    <Fact>
+    Public Sub TheAgreementGatesTheWizardUntilIAgree()
+        Run(Sub()
+                Globals.Sheet6.Agreed.Value = 0
+                Globals.Sheet6.LicenseAgreedTo.Value = ""
+                Globals.Sheet2.Activate()
+
+                Globals.Sheet2.RunWizard.PerformClick()
+                Shown(Of LicenseAgreement)().DisagreeButton.PerformClick()
+                Assert.Equal(0.0, Globals.Sheet6.Agreed.Value)
+                Assert.Null(Globals.Sheet6.LicenseAgreedTo.Value)
+                Assert.Empty(Application.OpenForms.OfType(Of Form)().Where(Function(f) TypeOf f Is LicenseAgreement OrElse TypeOf f Is WizardMainScreen))
+
+                Globals.Sheet2.RunWizard.PerformClick()
+                Shown(Of LicenseAgreement)().AgreeButton.PerformClick()
+                Shown(Of WizardMainScreen)().ReturnButton.PerformClick()
+                Assert.Equal(1.0, Globals.Sheet6.Agreed.Value)
+                Assert.Equal(Environment.UserName, Globals.Sheet6.LicenseAgreedTo.Value)
+
+                Globals.Sheet2.RunWizard.PerformClick()
+                Shown(Of WizardMainScreen)()
+                Assert.Empty(Application.OpenForms.OfType(Of LicenseAgreement)())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NextOnTheWelcomeScreenOpensTheReactionTimeCalculator()
+        Run(Sub()
+                Dim welcome As WizardMainScreen = OpenWizard()
+                welcome.NextButton.PerformClick()
+                Dim calculator As ReactionLoops = Shown(Of ReactionLoops)()
+                Assert.True(welcome.IsDisposed)
+                Assert.Equal(CStr(Globals.Sheet2.InputFilterTime.Value2), calculator.PointDelay.Text)
+            End Sub)
+    End Sub
+
+End Class
