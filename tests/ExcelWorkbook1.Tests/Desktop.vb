@@ -45,14 +45,17 @@ Friend Module Desktop
     End Sub
 
     ''' <summary>
-    ''' Waits until the newest open form of that type is the active window and has handled it.
+    ''' Waits for the newest open form of that type and, where the window manager has not made it
+    ''' the active window, clicks into it as a user does; returns it once it has handled that.
     ''' </summary>
     Friend Function Shown(Of T As Form)() As T
         Dim newest As T = Nothing
         WaitFor(Function()
                     newest = Application.OpenForms.OfType(Of T)().LastOrDefault()
-                    Return newest IsNot Nothing AndAlso Form.ActiveForm Is newest
+                    Return newest IsNot Nothing
                 End Function)
+        If Form.ActiveForm IsNot newest Then newest.Activate()
+        WaitFor(Function() Form.ActiveForm Is newest)
         Return newest
     End Function
 
@@ -69,7 +72,7 @@ Friend Module Desktop
     Friend Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim deadline As Date = Date.Now.AddSeconds(10)
         Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException()
+            If Date.Now > deadline Then Throw New TimeoutException(String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & If(f Is Form.ActiveForm, "*", "")  & If(f.Visible, "", "(hidden)"))))
             Application.DoEvents()
             Thread.Sleep(10)
         Loop

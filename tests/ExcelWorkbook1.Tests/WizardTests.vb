@@ -36,4 +36,46 @@ Public Class WizardTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TheSystemEstimatorOpensEachOfItsDialogs()
+        Run(Sub()
+                OpenWizard().NextButton.PerformClick()
+                Shown(Of ReactionLoops)().NextButton.PerformClick()
+                Dim estimator As SystemEstimator = Shown(Of SystemEstimator)()
+                estimator.EtherNetButton.PerformClick()
+                Shown(Of EtherNetStdCnctns)().GoBack.PerformClick()
+                estimator.PointBusButton.PerformClick()
+                Shown(Of PointBusStandardCnxns)().GoBack.PerformClick()
+                estimator.RemoteRackButton.PerformClick()
+                Shown(Of RemoteRack)().Button1.PerformClick()
+                Assert.Empty(Application.OpenForms.OfType(Of Form)().Where(Function(f) TypeOf f Is EtherNetStdCnctns OrElse TypeOf f Is PointBusStandardCnxns OrElse TypeOf f Is RemoteRack))
+
+                estimator.ModuleButton.PerformClick()
+                Assert.True(estimator.IsDisposed)
+                Shown(Of IOSizeForm)().GoBack.PerformClick()
+                Shown(Of SystemEstimator)().RatiosButton.PerformClick()
+                Shown(Of Ratios)().GoBack.PerformClick()
+                Shown(Of SystemEstimator)().CloseButton.PerformClick()
+                Assert.Empty(Application.OpenForms.OfType(Of SystemEstimator)())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheHelpButtonsOpenTheirWindows()
+        Run(Sub()
+                OpenWizard().NextButton.PerformClick()
+                Dim calculator As ReactionLoops = Shown(Of ReactionLoops)()
+                calculator.HelpBtn.PerformClick()
+                Assert.NotNull(Shown(Of ReactionImage)().PictureBox1.Image)
+                calculator.NextButton.PerformClick()
+                Dim estimator As SystemEstimator = Shown(Of SystemEstimator)()
+                estimator.EtherNetButton.PerformClick()
+                Shown(Of EtherNetStdCnctns)().Button1.PerformClick()
+                Shown(Of ConnectionTypes)().CloseButton.PerformClick()
+                estimator.PointBusButton.PerformClick()
+                Shown(Of PointBusStandardCnxns)().Button1.PerformClick()
+                Shown(Of ConnectionTypes)()
+            End Sub)
+    End Sub
+
 End Class
