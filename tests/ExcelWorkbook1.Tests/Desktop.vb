@@ -1,6 +1,6 @@
 ''' <summary>
-''' Opens the workbook once through the start, as the program does, and runs each test on the one
-''' thread that owns its forms, closing what a test left open.
+''' Runs each test on the one thread that owns the forms, in a workbook that the start has just
+''' opened from the document, as when the program starts; closes what the test left open.
 ''' </summary>
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Friend Module Desktop
@@ -28,15 +28,16 @@ Friend Module Desktop
         Dim failure As Runtime.ExceptionServices.ExceptionDispatchInfo = Nothing
         Owner.Invoke(Sub()
                          Try
-                             If Excel Is Nothing Then
-                                 Excel = Start.Open(AppDomain.CurrentDomain.BaseDirectory)
-                                 Excel.Window.Show()
-                             End If
+                             For Each slot As Reflection.FieldInfo In GetType(Globals).GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+                                 slot.SetValue(Nothing, Nothing)
+                             Next
+                             Excel = Start.Open(AppDomain.CurrentDomain.BaseDirectory)
+                             Excel.Window.Show()
                              test()
                          Catch ex As Exception
                              failure = Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex)
                          Finally
-                             For Each form As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot Excel?.Window).ToList()
+                             For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                  form.Dispose()
                              Next
                          End Try
@@ -63,7 +64,6 @@ Friend Module Desktop
     ''' Clicks Sheet2's button as a user does, on Sheet2, answering I Agree where the agreement opens.
     ''' </summary>
     Friend Function OpenWizard() As WizardMainScreen
-        Globals.Sheet2.Activate()
         Globals.Sheet2.RunWizard.PerformClick()
         Application.OpenForms.OfType(Of LicenseAgreement)().SingleOrDefault()?.AgreeButton.PerformClick()
         Return Shown(Of WizardMainScreen)()

@@ -3,9 +3,6 @@ Public Class WizardTests
     <Fact>
     Public Sub TheAgreementGatesTheWizardUntilIAgree()
         Run(Sub()
-                Globals.Sheet6.Agreed.Value = 0
-                Globals.Sheet6.LicenseAgreedTo.Value = ""
-                Globals.Sheet2.Activate()
 
                 Globals.Sheet2.RunWizard.PerformClick()
                 Shown(Of LicenseAgreement)().DisagreeButton.PerformClick()
