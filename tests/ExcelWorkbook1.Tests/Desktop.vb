@@ -69,6 +69,12 @@ Friend Module Desktop
         Return Shown(Of WizardMainScreen)()
     End Function
 
+    Friend Function OpenEstimator() As SystemEstimator
+        OpenWizard().NextButton.PerformClick()
+        Shown(Of ReactionLoops)().NextButton.PerformClick()
+        Return Shown(Of SystemEstimator)()
+    End Function
+
     Friend Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim deadline As Date = Date.Now.AddSeconds(10)
         Do Until condition()

@@ -36,9 +36,7 @@ Public Class WizardTests
     <Fact>
     Public Sub TheSystemEstimatorOpensEachOfItsDialogs()
         Run(Sub()
-                OpenWizard().NextButton.PerformClick()
-                Shown(Of ReactionLoops)().NextButton.PerformClick()
-                Dim estimator As SystemEstimator = Shown(Of SystemEstimator)()
+                Dim estimator As SystemEstimator = OpenEstimator()
                 estimator.EtherNetButton.PerformClick()
                 Shown(Of EtherNetStdCnctns)().GoBack.PerformClick()
                 estimator.PointBusButton.PerformClick()
