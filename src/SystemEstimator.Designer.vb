@@ -150,13 +150,13 @@ Partial Class SystemEstimator
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(24, 65)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         Me.TableLayoutPanel1.RowCount = 6
-        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 40.0!))
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 52.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 24.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 24.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 24.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 24.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 24.0!))
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(760, 166)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(760, 178)
         Me.TableLayoutPanel1.TabIndex = 1
         '
         'Header1
@@ -545,7 +545,7 @@ Partial Class SystemEstimator
         '
         'ModuleButton
         '
-        Me.ModuleButton.Location = New System.Drawing.Point(24, 250)
+        Me.ModuleButton.Location = New System.Drawing.Point(24, 262)
         Me.ModuleButton.Name = "ModuleButton"
         Me.ModuleButton.Size = New System.Drawing.Size(120, 40)
         Me.ModuleButton.TabIndex = 2
@@ -554,7 +554,7 @@ Partial Class SystemEstimator
         '
         'RatiosButton
         '
-        Me.RatiosButton.Location = New System.Drawing.Point(152, 250)
+        Me.RatiosButton.Location = New System.Drawing.Point(152, 262)
         Me.RatiosButton.Name = "RatiosButton"
         Me.RatiosButton.Size = New System.Drawing.Size(120, 40)
         Me.RatiosButton.TabIndex = 3
@@ -563,7 +563,7 @@ Partial Class SystemEstimator
         '
         'EtherNetButton
         '
-        Me.EtherNetButton.Location = New System.Drawing.Point(280, 250)
+        Me.EtherNetButton.Location = New System.Drawing.Point(280, 262)
         Me.EtherNetButton.Name = "EtherNetButton"
         Me.EtherNetButton.Size = New System.Drawing.Size(120, 40)
         Me.EtherNetButton.TabIndex = 4
@@ -572,7 +572,7 @@ Partial Class SystemEstimator
         '
         'PointBusButton
         '
-        Me.PointBusButton.Location = New System.Drawing.Point(408, 250)
+        Me.PointBusButton.Location = New System.Drawing.Point(408, 262)
         Me.PointBusButton.Name = "PointBusButton"
         Me.PointBusButton.Size = New System.Drawing.Size(120, 40)
         Me.PointBusButton.TabIndex = 5
@@ -581,7 +581,7 @@ Partial Class SystemEstimator
         '
         'RemoteRackButton
         '
-        Me.RemoteRackButton.Location = New System.Drawing.Point(536, 250)
+        Me.RemoteRackButton.Location = New System.Drawing.Point(536, 262)
         Me.RemoteRackButton.Name = "RemoteRackButton"
         Me.RemoteRackButton.Size = New System.Drawing.Size(120, 40)
         Me.RemoteRackButton.TabIndex = 6
@@ -590,7 +590,7 @@ Partial Class SystemEstimator
         '
         'CloseButton
         '
-        Me.CloseButton.Location = New System.Drawing.Point(664, 250)
+        Me.CloseButton.Location = New System.Drawing.Point(664, 262)
         Me.CloseButton.Name = "CloseButton"
         Me.CloseButton.Size = New System.Drawing.Size(120, 40)
         Me.CloseButton.TabIndex = 7
@@ -601,7 +601,7 @@ Partial Class SystemEstimator
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(808, 310)
+        Me.ClientSize = New System.Drawing.Size(808, 322)
         Me.Controls.Add(Me.CloseButton)
         Me.Controls.Add(Me.RemoteRackButton)
         Me.Controls.Add(Me.PointBusButton)
