@@ -1,7 +1,6 @@
 ' Stand-in for Excel's object model as a document customization sees it (Microsoft.Office.Tools.Excel
 ' and the Range of Microsoft.Office.Interop.Excel), which needs Excel itself: only the members that
 ' the workbook's files call. The cells live in the ClosedXML workbook that Start.vb opens.
-Imports System.ComponentModel
 
 Namespace Microsoft.Office.Interop.Excel
 

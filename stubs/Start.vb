@@ -2,8 +2,6 @@
 ' workbook document SafetyEstimator.workbook.txt (a line a cell: sheet, address, name, then a value or
 ' =formula) into a ClosedXML workbook, loads ExcelWorkbook1.dll from its own folder, creates and starts
 ' the host items as the runtime does, and shows the workbook window with the active sheet's controls.
-Imports System.Reflection
-Imports Microsoft.Office.Tools.Excel
 
 Public NotInheritable Class Start
     Implements IHostItemProvider, IRuntimeServiceProvider
