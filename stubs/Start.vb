@@ -9,7 +9,6 @@ Public NotInheritable Class Start
     Public ReadOnly Workbook As New XLWorkbook()
     Public ReadOnly HostItems As New List(Of IStartup)
     Public ReadOnly Window As New Form()
-    Public Property ActiveSheet As Worksheet
 
     <STAThread()> _
     Public Shared Sub Main()
@@ -58,7 +57,6 @@ Public NotInheritable Class Start
     ''' Makes the sheet the active one of the window, which then holds that sheet's controls.
     ''' </summary>
     Friend Sub Activate(ByVal sheet As Worksheet)
-        ActiveSheet = sheet
         Window.Text = sheet.Sheet.Name & " - SafetyEstimator.workbook.txt"
         Window.Controls.Clear()
         Window.Controls.AddRange(sheet.Controls.ToArray())
