@@ -69,16 +69,20 @@ Friend Module Desktop
         Return Shown(Of WizardMainScreen)()
     End Function
 
-    Friend Function OpenEstimator() As SystemEstimator
+    Friend Function OpenCalculator() As ReactionLoops
         OpenWizard().NextButton.PerformClick()
-        Shown(Of ReactionLoops)().NextButton.PerformClick()
+        Return Shown(Of ReactionLoops)()
+    End Function
+
+    Friend Function OpenEstimator() As SystemEstimator
+        OpenCalculator().NextButton.PerformClick()
         Return Shown(Of SystemEstimator)()
     End Function
 
     Friend Sub WaitFor(ByVal condition As Func(Of Boolean))
         Dim deadline As Date = Date.Now.AddSeconds(10)
         Do Until condition()
-            If Date.Now > deadline Then Throw New TimeoutException(String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & If(f Is Form.ActiveForm, "*", "")  & If(f.Visible, "", "(hidden)"))))
+            If Date.Now > deadline Then Throw New TimeoutException(String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.Name & If(f Is Form.ActiveForm, "*", "") & If(f.Visible, "", "(hidden)"))))
             Application.DoEvents()
             Thread.Sleep(10)
         Loop

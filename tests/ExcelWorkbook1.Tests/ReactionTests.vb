@@ -1,10 +1,5 @@
 Public Class ReactionTests
 
-    Private Shared Function OpenCalculator() As ReactionLoops
-        OpenWizard().NextButton.PerformClick()
-        Return Shown(Of ReactionLoops)()
-    End Function
-
     Private Shared Function Texts(ParamArray ByVal controls As Control()) As String()
         Return controls.Select(Function(c) c.Text).ToArray()
     End Function

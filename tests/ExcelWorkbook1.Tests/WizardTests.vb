@@ -3,7 +3,6 @@ Public Class WizardTests
     <Fact>
     Public Sub TheAgreementGatesTheWizardUntilIAgree()
         Run(Sub()
-
                 Globals.Sheet2.RunWizard.PerformClick()
                 Shown(Of LicenseAgreement)().DisagreeButton.PerformClick()
                 Assert.Equal(0.0, Globals.Sheet6.Agreed.Value)
@@ -58,8 +57,7 @@ Public Class WizardTests
     <Fact>
     Public Sub TheHelpButtonsOpenTheirWindows()
         Run(Sub()
-                OpenWizard().NextButton.PerformClick()
-                Dim calculator As ReactionLoops = Shown(Of ReactionLoops)()
+                Dim calculator As ReactionLoops = OpenCalculator()
                 calculator.HelpBtn.PerformClick()
                 Assert.NotNull(Shown(Of ReactionImage)().PictureBox1.Image)
                 calculator.NextButton.PerformClick()
