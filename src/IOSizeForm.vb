@@ -14,10 +14,10 @@ Public Class IOSizeForm
     Dim mixtype As Int16
 
     ''' <summary>
-    ''' Activated runs every time the form regains focus, not only when it is first shown, so all
-    ''' choices are reread from the sheet on each activation.
+    ''' Load runs once, when the form is first shown, so the choices are read from the sheet then and
+    ''' edits made since are kept when the form regains focus.
     ''' </summary>
-    Private Sub IOSizeForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub IOSizeForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.BringToFront()
         ' NumericUpDown throws if the assigned value lies outside Minimum and Maximum, which keep
         ' their defaults of 0 and 100 here. The sheet must therefore hold values in that range.

@@ -27,8 +27,9 @@ Partial Public Class PointBusStandardCnxns
 
         Globals.Sheet9.Activate()
         ' If all five rack counts are zero there is no rack connection to offer. The recorded
-        ' choice is forced to 0, so the No button gets checked below.
-        If Globals.Sheet8.ROCnt1.Value + Globals.Sheet8.ROCnt2.Value + Globals.Sheet8.ROCnt3.Value + Globals.Sheet8.ROCnt4.Value + Globals.Sheet8.ROCnt5.Value = 0 Then
+        ' choice is forced to 0, so the No button gets checked below. Val reads a count or RPI
+        ' typed as text as the number it starts with, or 0, as the late-bound operators cannot.
+        If Val(Globals.Sheet8.ROCnt1.Value) + Val(Globals.Sheet8.ROCnt2.Value) + Val(Globals.Sheet8.ROCnt3.Value) + Val(Globals.Sheet8.ROCnt4.Value) + Val(Globals.Sheet8.ROCnt5.Value) = 0 Then
 
             RackYesRadio.Enabled = False
             RackNoRadio.Enabled = False
@@ -47,42 +48,42 @@ Partial Public Class PointBusStandardCnxns
         End If
 
         'Set enabling of connection types
-        If Globals.Sheet8.RORPI1.Value = 0 Then
+        If Val(Globals.Sheet8.RORPI1.Value) = 0 Then
             RackRPI1.Enabled = False
         Else
             RackRPI1.Enabled = True
             RackRPI1.Text = Globals.Sheet8.RORPI1.Value
             ' Matching is by value. If two slots hold the same RPI, the later slot ends up
             ' checked.
-            If Globals.Sheet9.PointRackRPI.Value = Globals.Sheet8.RORPI1.Value Then RackRPI1.Checked = True
+            If Val(Globals.Sheet9.PointRackRPI.Value) = Val(Globals.Sheet8.RORPI1.Value) Then RackRPI1.Checked = True
         End If
-        If Globals.Sheet8.RORPI2.Value = 0 Then
+        If Val(Globals.Sheet8.RORPI2.Value) = 0 Then
             RackRPI2.Enabled = False
         Else
             RackRPI2.Enabled = True
             RackRPI2.Text = Globals.Sheet8.RORPI2.Value
-            If Globals.Sheet9.PointRackRPI.Value = Globals.Sheet8.RORPI2.Value Then RackRPI2.Checked = True
+            If Val(Globals.Sheet9.PointRackRPI.Value) = Val(Globals.Sheet8.RORPI2.Value) Then RackRPI2.Checked = True
         End If
-        If Globals.Sheet8.RORPI3.Value = 0 Then
+        If Val(Globals.Sheet8.RORPI3.Value) = 0 Then
             RackRPI3.Enabled = False
         Else
             RackRPI3.Enabled = True
             RackRPI3.Text = Globals.Sheet8.RORPI3.Value
-            If Globals.Sheet9.PointRackRPI.Value = Globals.Sheet8.RORPI3.Value Then RackRPI3.Checked = True
+            If Val(Globals.Sheet9.PointRackRPI.Value) = Val(Globals.Sheet8.RORPI3.Value) Then RackRPI3.Checked = True
         End If
-        If Globals.Sheet8.RORPI4.Value = 0 Then
+        If Val(Globals.Sheet8.RORPI4.Value) = 0 Then
             RackRPI4.Enabled = False
         Else
             RackRPI4.Enabled = True
             RackRPI4.Text = Globals.Sheet8.RORPI4.Value
-            If Globals.Sheet9.PointRackRPI.Value = Globals.Sheet8.RORPI4.Value Then RackRPI4.Checked = True
+            If Val(Globals.Sheet9.PointRackRPI.Value) = Val(Globals.Sheet8.RORPI4.Value) Then RackRPI4.Checked = True
         End If
-        If Globals.Sheet8.RORPI5.Value = 0 Then
+        If Val(Globals.Sheet8.RORPI5.Value) = 0 Then
             RackRPI5.Enabled = False
         Else
             RackRPI5.Enabled = True
             RackRPI5.Text = Globals.Sheet8.RORPI5.Value
-            If Globals.Sheet9.PointRackRPI.Value = Globals.Sheet8.RORPI5.Value Then RackRPI5.Checked = True
+            If Val(Globals.Sheet9.PointRackRPI.Value) = Val(Globals.Sheet8.RORPI5.Value) Then RackRPI5.Checked = True
         End If
 
 
@@ -91,27 +92,27 @@ Partial Public Class PointBusStandardCnxns
         DirectCnxnCnt1.Text = Globals.Sheet8.DCCnt1.Value
         ' This runs before the reload and recheck further down, so a zero count brings back a zero
         ' box and an unchecked box.
-        If Globals.Sheet8.DCCnt1.Value = 0 Then 'sets both the envelope and the display table to zero to avoid having stale data. 
+        If Val(Globals.Sheet8.DCCnt1.Value) = 0 Then 'sets both the envelope and the display table to zero to avoid having stale data. 
             Globals.Sheet9.PointDirectCnxn1.Value = 0
             Globals.Sheet8.DirectChk1.Value = 0
         End If
         DirectCnxnCnt2.Text = Globals.Sheet8.DCCnt2.Value
-        If Globals.Sheet8.DCCnt2.Value = 0 Then
+        If Val(Globals.Sheet8.DCCnt2.Value) = 0 Then
             Globals.Sheet9.PointDirectCnxn2.Value = 0
             Globals.Sheet8.DirectChk2.Value = 0
         End If
         DirectCnxnCnt3.Text = Globals.Sheet8.DCCnt3.Value
-        If Globals.Sheet8.DCCnt3.Value = 0 Then
+        If Val(Globals.Sheet8.DCCnt3.Value) = 0 Then
             Globals.Sheet9.PointDirectCnxn3.Value = 0
             Globals.Sheet8.DirectChk3.Value = 0
         End If
         DirectCnxnCnt4.Text = Globals.Sheet8.DCCnt4.Value
-        If Globals.Sheet8.DCCnt4.Value = 0 Then
+        If Val(Globals.Sheet8.DCCnt4.Value) = 0 Then
             Globals.Sheet9.PointDirectCnxn4.Value = 0
             Globals.Sheet8.DirectChk4.Value = 0
         End If
         DirectCnxnCnt5.Text = Globals.Sheet8.DCCnt5.Value
-        If Globals.Sheet8.DCCnt5.Value = 0 Then
+        If Val(Globals.Sheet8.DCCnt5.Value) = 0 Then
             Globals.Sheet9.PointDirectCnxn5.Value = 0
             Globals.Sheet8.DirectChk5.Value = 0
         End If
@@ -130,9 +131,8 @@ Partial Public Class PointBusStandardCnxns
         DrctPntCnxns4.Text = Globals.Sheet9.PointDirectCnxn4.Value
         DrctPntCnxns5.Text = Globals.Sheet9.PointDirectCnxn5.Value
 
-        ' Checking a box that was unchecked raises its handler. That handler replaces the count
-        ' just loaded with the DCCnt value. This happens only when the box changes state, normally
-        ' on the first activation.
+        ' Checking a box that was unchecked raises its handler, normally on the first activation.
+        ' The flag is already 1 then, so the handler keeps the count just loaded.
         If Globals.Sheet8.DirectChk1.Value = 1 Then DirectPointCheck1.Checked = True
         If Globals.Sheet8.DirectChk2.Value = 1 Then DirectPointCheck2.Checked = True
         If Globals.Sheet8.DirectChk3.Value = 1 Then DirectPointCheck3.Checked = True
@@ -164,10 +164,13 @@ Partial Public Class PointBusStandardCnxns
         ' Unchecking always resets the count and the recheck flag to 0, whatever was typed.
         If DirectPointCheck1.Checked Then
 
-            ' Setting Text raises DrctPntCnxns1_TextChanged, which writes the same cell as the
-            ' next line.
-            DrctPntCnxns1.Text = Globals.Sheet8.DCCnt1.Value
-            Globals.Sheet9.PointDirectCnxn1.Value = Globals.Sheet8.DCCnt1.Value
+            ' A flag already at 1 means Activated is rechecking the box, so the saved count stays.
+            If Globals.Sheet8.DirectChk1.Value = 0 Then
+                ' Setting Text raises DrctPntCnxns1_TextChanged, which writes the same cell as the
+                ' next line.
+                DrctPntCnxns1.Text = Globals.Sheet8.DCCnt1.Value
+                Globals.Sheet9.PointDirectCnxn1.Value = Globals.Sheet8.DCCnt1.Value
+            End If
             Globals.Sheet8.DirectChk1.Value = 1 'Used to recheck the checkbox later down the road.
 
         Else
@@ -193,8 +196,10 @@ Partial Public Class PointBusStandardCnxns
 
         If DirectPointCheck2.Checked Then
 
-            DrctPntCnxns2.Text = Globals.Sheet8.DCCnt2.Value
-            Globals.Sheet9.PointDirectCnxn2.Value = Globals.Sheet8.DCCnt2.Value
+            If Globals.Sheet8.DirectChk2.Value = 0 Then
+                DrctPntCnxns2.Text = Globals.Sheet8.DCCnt2.Value
+                Globals.Sheet9.PointDirectCnxn2.Value = Globals.Sheet8.DCCnt2.Value
+            End If
             Globals.Sheet8.DirectChk2.Value = 1
 
         Else
@@ -218,8 +223,10 @@ Partial Public Class PointBusStandardCnxns
 
         If DirectPointCheck3.Checked Then
 
-            DrctPntCnxns3.Text = Globals.Sheet8.DCCnt3.Value
-            Globals.Sheet9.PointDirectCnxn3.Value = Globals.Sheet8.DCCnt3.Value
+            If Globals.Sheet8.DirectChk3.Value = 0 Then
+                DrctPntCnxns3.Text = Globals.Sheet8.DCCnt3.Value
+                Globals.Sheet9.PointDirectCnxn3.Value = Globals.Sheet8.DCCnt3.Value
+            End If
             Globals.Sheet8.DirectChk3.Value = 1
 
         Else
@@ -242,8 +249,10 @@ Partial Public Class PointBusStandardCnxns
 
         If DirectPointCheck4.Checked Then
 
-            DrctPntCnxns4.Text = Globals.Sheet8.DCCnt4.Value
-            Globals.Sheet9.PointDirectCnxn4.Value = Globals.Sheet8.DCCnt4.Value
+            If Globals.Sheet8.DirectChk4.Value = 0 Then
+                DrctPntCnxns4.Text = Globals.Sheet8.DCCnt4.Value
+                Globals.Sheet9.PointDirectCnxn4.Value = Globals.Sheet8.DCCnt4.Value
+            End If
             Globals.Sheet8.DirectChk4.Value = 1
 
         Else
@@ -266,8 +275,10 @@ Partial Public Class PointBusStandardCnxns
 
         If DirectPointCheck5.Checked Then
 
-            DrctPntCnxns5.Text = Globals.Sheet8.DCCnt5.Value
-            Globals.Sheet9.PointDirectCnxn5.Value = Globals.Sheet8.DCCnt5.Value
+            If Globals.Sheet8.DirectChk5.Value = 0 Then
+                DrctPntCnxns5.Text = Globals.Sheet8.DCCnt5.Value
+                Globals.Sheet9.PointDirectCnxn5.Value = Globals.Sheet8.DCCnt5.Value
+            End If
             Globals.Sheet8.DirectChk5.Value = 1
 
         Else

@@ -1,6 +1,6 @@
 Public Class Ratios
 
-    Private Sub Ratios_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub Ratios_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.BringToFront()
         ' Sheet cells hold fractions, so 0.2 becomes 20. A cell above 1 exceeds the default
         ' Maximum of 100 and throws.

@@ -108,8 +108,8 @@ Public Class ReactionLoops
         WatchdogTime.Text = Globals.Sheet2.SafetyTaskWatchdog.Value2
 
         ' Value2 comes back as Object, so this comparison is late-bound on whatever the two cells
-        ' hold.
-        If Globals.Sheet2.SafetyTaskWatchdog.Value2 > Globals.Sheet2.SafetyTaskPeriod.Value2 Then
+        ' hold. A period typed as text is no number to compare with, so it raises no warning.
+        If Not TypeOf Globals.Sheet2.SafetyTaskPeriod.Value2 Is String AndAlso Globals.Sheet2.SafetyTaskWatchdog.Value2 > Globals.Sheet2.SafetyTaskPeriod.Value2 Then
             SafetyTaskRate.BackColor = Color.Red
             MsgBox("Set your Execution Time so the Watchdog time is less than the Safety Task Rate", MsgBoxStyle.OkOnly, "Warning")
             Warning.Visible = True

@@ -66,6 +66,12 @@ Public Class ConnectionTests
                     Assert.True(.RackNoRadio.Checked)
                 End With
                 Assert.Equal(0.0, Globals.Sheet9.PointRackCnxn.Value)
+
+                Dim ethernet As EtherNetStdCnctns = OpenEtherNet(estimator)
+                Enter(ethernet, 0, "x", "2x")
+                Enter(ethernet, 1, "x")
+                estimator.PointBusButton.PerformClick()
+                Assert.False(Shown(Of PointBusStandardCnxns)().RackYesRadio.Enabled)
             End Sub)
     End Sub
 
@@ -85,15 +91,17 @@ Public Class ConnectionTests
                     .RackRPI2.Checked = True
                     .DirectPointCheck1.Checked = True
                     Assert.Equal("10", .DrctPntCnxns1.Text)
+                    .DrctPntCnxns1.Text = "7"
                     .GoBack.PerformClick()
                 End With
-                Assert.Equal({1.0, 50.0, 10.0, 1.0}, {Globals.Sheet9.PointRackCnxn.Value, Globals.Sheet9.PointRackRPI.Value, Globals.Sheet9.PointDirectCnxn1.Value, Globals.Sheet8.DirectChk1.Value})
+                Assert.Equal({1.0, 50.0, 7.0, 1.0}, {Globals.Sheet9.PointRackCnxn.Value, Globals.Sheet9.PointRackRPI.Value, Globals.Sheet9.PointDirectCnxn1.Value, Globals.Sheet8.DirectChk1.Value})
 
                 estimator.PointBusButton.PerformClick()
                 With Shown(Of PointBusStandardCnxns)()
                     Assert.True(.RackYesRadio.Checked)
                     Assert.True(.RackRPI2.Checked)
                     Assert.True(.DirectPointCheck1.Checked)
+                    Assert.Equal("7", .DrctPntCnxns1.Text)
                     .DirectPointCheck1.Checked = False
                     Assert.Equal("0", .DrctPntCnxns1.Text)
                 End With

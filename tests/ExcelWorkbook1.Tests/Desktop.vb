@@ -61,6 +61,16 @@ Friend Module Desktop
     End Function
 
     ''' <summary>
+    ''' Makes the workbook window the active one, then clicks back into the form, as a user does.
+    ''' </summary>
+    Friend Sub ComeBackTo(ByVal dialog As Form)
+        Excel.Window.Activate()
+        WaitFor(Function() Form.ActiveForm Is Excel.Window)
+        dialog.Activate()
+        WaitFor(Function() Form.ActiveForm Is dialog)
+    End Sub
+
+    ''' <summary>
     ''' Clicks Sheet2's button as a user does, on Sheet2, answering I Agree where the agreement opens.
     ''' </summary>
     Friend Function OpenWizard() As WizardMainScreen

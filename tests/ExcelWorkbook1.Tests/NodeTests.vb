@@ -24,6 +24,7 @@ Public Class NodeTests
                     Assert.Equal({2D, 2D}, {.InputDataSize.Value, .OutputDataSize.Value})
                     .ModuleType.SelectedIndex = 5
                     .InputMix.SelectedIndex = 4
+                    ComeBackTo(Shown(Of IOSizeForm)())
                     Assert.Equal({7D, 2D}, {.InputDataSize.Value, .OutputDataSize.Value})
                     .GoBack.PerformClick()
                 End With
@@ -71,6 +72,7 @@ Public Class NodeTests
                     .RatioSafetyOnly.Value = 25
                     .RatioSafetyStd.Value = 45
                     Assert.Equal({"75", "55"}, {.SafetyOnlyRatioLabel.Text, .SafetyStdRatioLabel.Text})
+                    ComeBackTo(Shown(Of Ratios)())
                     .GoBack.PerformClick()
                 End With
                 Assert.Equal({0.25, 0.25, 0.25, 0.45, 0.45, 0.45}, {Globals.Sheet4.SafetyOnlyRatio125.Value, Globals.Sheet4.SafetyOnlyRatio250.Value, Globals.Sheet4.SafetyOnlyRatio500.Value, Globals.Sheet4.SafetyStdRatio125.Value, Globals.Sheet4.SafetyStdRatio250.Value, Globals.Sheet4.SafetyStdRatio500.Value})

@@ -36,6 +36,9 @@ Public Class ReactionTests
                     Assert.Equal({"20", "10"}, Texts(.WatchdogTime, .StandardLogicTime))
                     Assert.Equal(Color.White, .SafetyTaskRate.BackColor)
                     Assert.False(.Warning.Visible)
+
+                    .SafetyOutputRate.Text = "x"
+                    Assert.Empty(Answering(Sub() .SafetyTaskRate.Text = "12"))
                 End With
             End Sub)
     End Sub
