@@ -522,7 +522,7 @@ Public Class IOSizeForm
     ''' lists are then refilled so the positions below apply even when it did not. Selecting input
     ''' position 1 and output position 2 raises their handlers, which look up 2 and 2 for module 2.
     ''' </summary>
-    Private Sub ResetToDefault_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToDefault.Click
+    Private Sub ResetToDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetToDefault.Click
         ModuleType.SelectedIndex = 2
         InputMix.Items.Clear()
         InputMix.Items.AddRange(IB8xob8In)

@@ -412,10 +412,9 @@ Public Class EtherNetStdCnctns
     End Sub
 
     ''' <summary>
-    ''' Wired to helpBtn despite its name. That button is visible only while the total exceeds the
-    ''' available bandwidth.
+    ''' The help button is visible only while the total exceeds the available bandwidth.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpBtn.Click
+    Private Sub helpBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpBtn.Click
         MsgBox("You have exceeded the bandwidth available from the bridge, reduce the number of connections and/or increase the RPIs")
 
     End Sub

@@ -15,7 +15,7 @@ Public Class WizardMainScreen
     End Sub
 
    
-    Private Sub Wizard1_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
+    Private Sub WizardMainScreen_Activated(sender As Object, e As System.EventArgs) Handles Me.Activated
         ' Fires on every activation, so Sheet2 comes forward whenever this form regains focus.
         Globals.Sheet2.Activate()
     End Sub
