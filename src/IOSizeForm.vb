@@ -51,8 +51,8 @@ Public Class IOSizeForm
         Globals.Sheet4.InputAssemblyType.Value = InputMix.SelectedIndex
         Globals.Sheet4.OutputAssemblyType.Value = OutputMix.SelectedIndex
 
-        Dim form1 As New SystemEstimator
-        form1.Show()
+        Dim SystemEstimator As New SystemEstimator
+        SystemEstimator.Show()
         ' Disposing closes and releases this form, so a later visit needs a new instance.
         Me.Dispose()
 

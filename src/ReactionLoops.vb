@@ -7,8 +7,8 @@ Public Class ReactionLoops
 
     Private Sub NextButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NextButton.Click
         ' Show the next form before disposing this one; disposing closes this window.
-        Dim n As New SystemEstimator
-        n.Show()
+        Dim SystemEstimator As New SystemEstimator
+        SystemEstimator.Show()
         Me.Dispose()
     End Sub
 
@@ -96,8 +96,8 @@ Public Class ReactionLoops
     Private Sub OptimizeButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptimizeButton.Click
         ' Shown modeless; this form stays open, and Activated reloads its values when focus
         ' returns.
-        Dim l As New TweakMultipliers
-        l.Show()
+        Dim TweakMultipliers As New TweakMultipliers
+        TweakMultipliers.Show()
     End Sub
 
     Private Sub SafetyTaskRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SafetyTaskRate.TextChanged
@@ -177,15 +177,15 @@ Public Class ReactionLoops
     End Sub
 
     Private Sub HelpBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpBtn.Click
-        Dim q As New ReactionImage
-        q.Show()
+        Dim ReactionImage As New ReactionImage
+        ReactionImage.Show()
     End Sub
 
 
     Public LastPage As Integer = 3
 
     Private Sub ControllerSettingBtn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ControllerSettingBtn.Click
-        Dim r As New ControllerSettings
-        r.Show()
+        Dim ControllerSettings As New ControllerSettings
+        ControllerSettings.Show()
     End Sub
 End Class
