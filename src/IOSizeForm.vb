@@ -5,13 +5,12 @@ Public Class IOSizeForm
     ''' OutputAssemblyType. It also selects the row in the size tables below, so entries must not be
     ''' reordered on their own.
     ''' </summary>
-    Dim I_List4() As String = {"Safety", "Safety + Combined Status + Muting", "Safety + SI Pt.Status", "Safety + SI Pt.Status + Muting", "Safety + Pt.Status + Muting", "Safety + Readbk + Pt.Status + Muting", "Safety+SI Pt.Status+Muting+Test Outs", "Safety+Readbk+Pt.Status+Muting+Test Outs"}
-    Dim I_List3() As String = {"Safety", "Safety + Combined Status + Muting", "Safety + Pt.Status", "Safety + Pt.Status + Muting", "Safety+Pt.Status+Muting+Test Outs"}
+    Dim IB8xobv4In() As String = {"Safety", "Safety + Combined Status + Muting", "Safety + SI Pt.Status", "Safety + SI Pt.Status + Muting", "Safety + Pt.Status + Muting", "Safety + Readbk + Pt.Status + Muting", "Safety+SI Pt.Status+Muting+Test Outs", "Safety+Readbk+Pt.Status+Muting+Test Outs"}
+    Dim IB16In() As String = {"Safety", "Safety + Combined Status + Muting", "Safety + Pt.Status", "Safety + Pt.Status + Muting", "Safety+Pt.Status+Muting+Test Outs"}
     Dim IB8xob8In() As String = {"Safety", "Safety + Combined Status + Muting", "Safety + Pt.Status + Muting", "Safety + Readbk + Pt.Status + Muting", "Safety+Readbk+Pt.Status+Muting+Test Outs"}
     Dim IB12In() As String = {"Safety", "Small Safety + Pt.Status", "Safety + Pt.Status", "Safety + Combined Status + Muting", "Safety + Pt.Status + Muting", "Safety + Pt.Status + Muting + Test Outs"}
     Dim IB8xob8Out() As String = {"Test", "Safety", "Combined", "None"}
     Dim IB12Out() As String = {"Test", "None"}
-    Dim mixtype As Int16
 
     ''' <summary>
     ''' Load runs once, when the form is first shown, so the choices are read from the sheet then and
@@ -27,7 +26,7 @@ Public Class IOSizeForm
         ' That handler refills both lists and selects their first entries, so the sizes loaded
         ' just above are recomputed from the lookup tables. The stored value is a position in the
         ' ModuleType items, so reordering those items changes the meaning of every saved sheet.
-        ModuleType.SelectedIndex = CInt(Globals.Sheet4.ModuleTypeSelection.Value)
+        ModuleType.SelectedIndex = Globals.Sheet4.ModuleTypeSelection.Value
         ' Refills the assembly lists for the module without selecting an entry, so the saved
         ' positions below can be applied. This also covers the case where the module index did not
         ' change and no event fired.
@@ -111,19 +110,19 @@ Public Class IOSizeForm
                 Else
                     If ModuleType.SelectedIndex = 3 Then
                         InputMix.Items.Clear()
-                        InputMix.Items.AddRange(I_List4)
+                        InputMix.Items.AddRange(IB8xobv4In)
                         OutputMix.Items.Clear()
                         OutputMix.Items.AddRange(IB8xob8Out)
                     Else
                         If ModuleType.SelectedIndex = 4 Then
                             InputMix.Items.Clear()
-                            InputMix.Items.AddRange(I_List4)
+                            InputMix.Items.AddRange(IB8xobv4In)
                             OutputMix.Items.Clear()
                             OutputMix.Items.AddRange(IB8xob8Out)
                         Else
                             If ModuleType.SelectedIndex = 5 Then
                                 InputMix.Items.Clear()
-                                InputMix.Items.AddRange(I_List3)
+                                InputMix.Items.AddRange(IB16In)
                                 OutputMix.Items.Clear()
                                 OutputMix.Items.AddRange(IB12Out)
                             End If
@@ -137,7 +136,7 @@ Public Class IOSizeForm
     ''' <summary>
     ''' Picking a module refills both lists and selects their first entries so the data sizes follow
     ''' at once. Index 0 uses IB12In and IB12Out, 1 and 2 use IB8xob8In and IB8xob8Out, 3 and 4 use
-    ''' I_List4 with IB8xob8Out, and 5 uses I_List3 with IB12Out. This mapping must match
+    ''' IB8xobv4In with IB8xob8Out, and 5 uses IB16In with IB12Out. This mapping must match
     ''' Process_ModuleType_Change and the size tables.
     ''' </summary>
     Private Sub ModuleType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModuleType.SelectedIndexChanged
@@ -167,7 +166,7 @@ Public Class IOSizeForm
                 Else
                     If ModuleType.SelectedIndex = 3 Then
                         InputMix.Items.Clear()
-                        InputMix.Items.AddRange(I_List4)
+                        InputMix.Items.AddRange(IB8xobv4In)
                         InputMix.SelectedIndex = 0
                         OutputMix.Items.Clear()
                         OutputMix.Items.AddRange(IB8xob8Out)
@@ -175,7 +174,7 @@ Public Class IOSizeForm
                     Else
                         If ModuleType.SelectedIndex = 4 Then
                             InputMix.Items.Clear()
-                            InputMix.Items.AddRange(I_List4)
+                            InputMix.Items.AddRange(IB8xobv4In)
                             InputMix.SelectedIndex = 0
                             OutputMix.Items.Clear()
                             OutputMix.Items.AddRange(IB8xob8Out)
@@ -183,7 +182,7 @@ Public Class IOSizeForm
                         Else
                             If ModuleType.SelectedIndex = 5 Then
                                 InputMix.Items.Clear()
-                                InputMix.Items.AddRange(I_List3)
+                                InputMix.Items.AddRange(IB16In)
                                 InputMix.SelectedIndex = 0
                                 OutputMix.Items.Clear()
                                 OutputMix.Items.AddRange(IB12Out)
